@@ -1,4 +1,6 @@
 Imports UP2013EDIT
+Imports UP2013Module
+Imports UP2013OPTION
 
 ''' <summary>
 ''' The example: shows the dialog that the first argument names, as a caller would, and prints
@@ -38,10 +40,55 @@ Module Program
                 jump.ShowDialog()
                 Console.WriteLine("Ok=" & jump.Ok)
                 Console.WriteLine("Address=" & jump.Address)
+            Case "option"
+                ShowOption(args)
             Case Else
-                Console.WriteLine("usage: Example fill|find [Language] | goto hex|dec|oct [Language]")
+                Console.WriteLine("usage: Example fill|find [Language] | goto hex|dec|oct [Language]" &
+                                  " | option [Language] [Oem] [HardVer] [MbVer] [OperType]")
                 Environment.ExitCode = 2
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' Shows the Options dialog for one device with 4 GB of NAND and no NOR or SRAM, and one host,
+    ''' then prints Ok, what was changed and the whole summary.
+    ''' </summary>
+    Private Sub ShowOption(ByVal args As String())
+        Dim dev As gDeviceStructure
+        dev.Vcc = 3300 : dev.Vccq = 1800 : dev.Vccio = 1800 : dev.Vpp = 3300 : dev.OverCurrent = 200
+        dev.PulseNand = 100 : dev.TimeOutNand = 700 : dev.TimeEraseNand = 100
+        dev.SizeAllNand = 4L * 1073741824
+
+        Dim opt As gOptionStructure
+        opt.Language = Arg(args, 1)
+        opt.Oem = If(Arg(args, 2) = "", "PRO", Arg(args, 2))
+        opt.HardVer = Arg(args, 3)
+        opt.MbVer = Arg(args, 4)
+        opt.OperType = Arg(args, 5)
+        opt.Vcc = 3300 : opt.VccQ = 1800 : opt.VccIO = 1800 : opt.Vpp = 3300 : opt.OverCurrent = 200
+        opt.Alarm = True : opt.CheckTouch = True : opt.Beep = True
+        opt.PulseNand = 100 : opt.TimeOutNand = 700 : opt.TimeEraseNand = 100 : opt.PulseSram = 100
+        opt.ClearBufferSelect = True
+        opt.BufferPath = gcBasePath & "\BUF"
+        opt.ChecksumAlgo = "CheckSum64"
+        opt.NoneChecksumBigBuffer = 2L * 1073741824
+        opt.StartByTouched = True : opt.StartByWaitTimes = 5 : opt.ReportToAuto = True
+        opt.LogPath = gcBasePath & "\Log"
+
+        Dim sta As gStatsStructure
+        sta.MaxSuccess = 50000 : sta.MaxFalure = 1000
+        sta.Success = {120} : sta.Falure = {3} : sta.Times = {3600}
+
+        Dim options As New FormOption
+        options.Opt = opt
+        options.Dev = dev
+        options.Sta = sta
+        options.ShowDialog()
+        Console.WriteLine("Ok=" & options.Ok)
+        Console.WriteLine("Changes=")
+        Console.WriteLine(options.GetOptInfo(options.Opt, opt, options.Sta, sta, dev))
+        Console.WriteLine("Summary=")
+        Console.WriteLine(options.GetOptInfo(options.Opt, options.Sta, dev))
     End Sub
 
     ''' <summary>The argument at index, or "" when it is not given.</summary>

@@ -190,6 +190,12 @@ Public Class LanguageTests
         Assert.Equal("查找", Shown(find).Text)
         Assert.Equal("跳到指定地址", Shown(jump).Text)
         fill.Dispose() : find.Dispose() : jump.Dispose()
+        Dim opt As New UP2013Module.gOptionStructure
+        opt.Language = "Chinese"
+        Using options As New UP2013OPTION.FormOption
+            options.Opt = opt
+            Assert.Equal("设置选项", Shown(options).Text)
+        End Using
         fill = New FormFill : find = New FormFind : jump = New FormGoto
         fill.Language = "German"
         Assert.Equal("Fill", Shown(fill).Text)
