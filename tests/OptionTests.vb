@@ -103,6 +103,19 @@ Public Class OptionTests
     End Sub
 
     <Fact>
+    Public Sub ResetCurrentClearsOnlyTheCurrentHostsCounts()
+        Using form = NewOption(Options(), NandDevice())
+            Assert.Equal("3600", form.TextBoxTimes.Text)
+            form.TabControlOptions.SelectedTab = form.TabPageStats
+            form.ButtonReset.PerformClick()
+            Assert.Equal({0, 7}, form.Sta.Success)
+            Assert.Equal({0, 1}, form.Sta.Falure)
+            Assert.Equal({0, 60}, form.Sta.Times)
+            Assert.Equal("0", form.TextBoxTimes.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheChangeSummaryListsOnlyWhatChanged()
         Dim form As New FormOption
         Dim dev = NandDevice()
@@ -123,6 +136,8 @@ Public Class OptionTests
         Assert.StartsWith("   Program Voltage: VCC: 3.30V, VCCQ: 1.80V, VCCIO: 1.80V, VPP: 3.30V" & vbCrLf, info)
         Assert.Contains("   Select checksum type: MD5" & vbCrLf, info)
         Assert.Contains("   Max. Success: 50000." & vbCrLf, info)
+        Assert.Contains("   Current Success: 120." & vbCrLf & "   Current Failure: 3." & vbCrLf &
+                        "   Elapsed Time: 3600s" & vbCrLf, info)
         Assert.EndsWith("   Modify the log file pathModify the log file path: Log", info)
     End Sub
 

@@ -274,6 +274,7 @@ Public Class FormOption
         ' displayed. This matches the "Site #1" caption.
         Me.TextBoxSuccess.Text = mSta.Success(mStatsNow).ToString
         Me.TextBoxFalure.Text = mSta.Falure(mStatsNow).ToString
+        Me.TextBoxTimes.Text = mSta.Times(mStatsNow).ToString
         ' This removes the designer's sample nodes, and nothing adds new ones here, so the tree
         ' stays empty.
         Me.TreeViewStatsInfo.Nodes.Clear()
@@ -501,9 +502,9 @@ Public Class FormOption
         '显示统计
         GetOptInfo += Lang("   最大成功: ", "   Max. Success: ") & sta.MaxSuccess.ToString() & Lang("次", ".") + vbCrLf
         GetOptInfo += Lang("   最大错误: ", "   Max. Failure: ") & sta.MaxFalure.ToString() & Lang("次", ".") + vbCrLf
-        GetOptInfo += Lang("   成功计数: ", "   Current Success: ") & sta.Success.ToString() & Lang("次", ".") + vbCrLf
-        GetOptInfo += Lang("   错误计数: ", "   Current Failure: ") & sta.Falure.ToString() & Lang("次", ".") + vbCrLf
-        GetOptInfo += Lang("   累计耗时: ", "   Elapsed Time: ") & sta.Times.ToString() & Lang("秒", "s") + vbCrLf
+        GetOptInfo += Lang("   成功计数: ", "   Current Success: ") & sta.Success(mStatsNow).ToString() & Lang("次", ".") + vbCrLf
+        GetOptInfo += Lang("   错误计数: ", "   Current Failure: ") & sta.Falure(mStatsNow).ToString() & Lang("次", ".") + vbCrLf
+        GetOptInfo += Lang("   累计耗时: ", "   Elapsed Time: ") & sta.Times(mStatsNow).ToString() & Lang("秒", "s") + vbCrLf
 
         '显示开始设定
         GetOptInfo += Lang("   器件接触良好后启动编程操作: ", "   Start operation after good contacts: ") & opt.StartByTouched.ToString() & vbCrLf
@@ -640,6 +641,17 @@ Public Class FormOption
             mSta.Falure(k) = 0
             mSta.Times(k) = 0
         Next k
+        Me.TextBoxSuccess.Text = "0"
+        Me.TextBoxFalure.Text = "0"
+        Me.TextBoxTimes.Text = "0"
+    End Sub
+
+    '清除当前主机统计
+    Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
+        ' Like Reset All, this writes mSta directly, for the current host only.
+        mSta.Success(mStatsNow) = 0
+        mSta.Falure(mStatsNow) = 0
+        mSta.Times(mStatsNow) = 0
         Me.TextBoxSuccess.Text = "0"
         Me.TextBoxFalure.Text = "0"
         Me.TextBoxTimes.Text = "0"
