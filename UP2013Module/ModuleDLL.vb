@@ -29,7 +29,6 @@ Public Module ModuleDLL
         Dim PulseNor As Integer
         Dim TimeOutNor As Integer
         Dim TimeEraseNorOnce As Integer
-        Dim TimeEraseNorBlock As Integer
         Dim PulseNand As Integer
         Dim TimeOutNand As Integer
         Dim TimeEraseNand As Integer

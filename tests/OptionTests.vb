@@ -127,13 +127,20 @@ Public Class OptionTests
         Assert.Equal("   VCC: 3.50V" & vbCrLf & "   Program Pulse NAND: 140nS",
                      form.GetOptInfo(changed, old, Stats(), Stats(), dev))
         Assert.Equal("", form.GetOptInfo(old, old, Stats(), Stats(), dev))
+        dev.SizeAllNand = 0 : dev.SizeAllNor = GB
+        form.Dev = dev
+        old.TimeEraseNorOnce = 10 : changed = old : changed.TimeEraseNorOnce = 20
+        Assert.Equal("   Erase Timeout NOR: 20S", form.GetOptInfo(changed, old, Stats(), Stats(), dev))
     End Sub
 
     <Fact>
     Public Sub TheFullSummaryListsEverySetting()
         Dim form As New FormOption
-        Dim info = form.GetOptInfo(Options(), Stats(), NandDevice())
+        Dim opt = Options()
+        opt.TimeEraseNorOnce = 20
+        Dim info = form.GetOptInfo(opt, Stats(), NandDevice())
         Assert.StartsWith("   Program Voltage: VCC: 3.30V, VCCQ: 1.80V, VCCIO: 1.80V, VPP: 3.30V" & vbCrLf, info)
+        Assert.Contains("   Erase Timeout NOR: 20S" & vbCrLf, info)
         Assert.Contains("   Select checksum type: MD5" & vbCrLf, info)
         Assert.Contains("   Max. Success: 50000." & vbCrLf, info)
         Assert.Contains("   Current Success: 120." & vbCrLf & "   Current Failure: 3." & vbCrLf &

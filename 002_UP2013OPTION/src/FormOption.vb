@@ -388,8 +388,8 @@ Public Class FormOption
             If optnew.TimeOutNor <> optold.TimeOutNor Then
                 GetOptInfo += Lang("   编程超时NOR: ", "   Program Timeout NOR: ") & optnew.TimeOutNor.ToString() & "uS" & vbCrLf
             End If
-            If optnew.TimeEraseNorBlock <> optold.TimeEraseNorBlock Then
-                GetOptInfo += Lang("   擦除超时NOR: ", "   Erase Timeout NOR: ") & optnew.TimeEraseNorBlock.ToString() & "S" & vbCrLf
+            If optnew.TimeEraseNorOnce <> optold.TimeEraseNorOnce Then
+                GetOptInfo += Lang("   擦除超时NOR: ", "   Erase Timeout NOR: ") & optnew.TimeEraseNorOnce.ToString() & "S" & vbCrLf
             End If
         End If
         If mDev.SizeAllNand > 0 Then
@@ -480,7 +480,7 @@ Public Class FormOption
         '显示编程状态
         GetOptInfo += Lang("   编程脉冲NOR: ", "   Program Pulse NOR: ") & opt.PulseNor.ToString() & "nS" + vbCrLf
         GetOptInfo += Lang("   编程超时NOR: ", "   Program Timeout NOR: ") & opt.TimeOutNor.ToString() & "uS" + vbCrLf
-        GetOptInfo += Lang("   擦除超时NOR: ", "   Erase Timeout NOR: ") & opt.TimeEraseNorBlock.ToString() & "S" + vbCrLf
+        GetOptInfo += Lang("   擦除超时NOR: ", "   Erase Timeout NOR: ") & opt.TimeEraseNorOnce.ToString() & "S" + vbCrLf
         GetOptInfo += Lang("   编程脉冲NAND: ", "   Program Pulse NAND: ") & opt.PulseNand.ToString() & "nS" + vbCrLf
         GetOptInfo += Lang("   编程超时NAND: ", "   Program Timeout NAND: ") & opt.TimeOutNand.ToString() & "uS" + vbCrLf
         GetOptInfo += Lang("   擦除超时NAND: ", "   Erase Timeout NAND: ") & opt.TimeEraseNand.ToString() & "S" + vbCrLf
