@@ -46,6 +46,12 @@ Public Class FillTests
             Assert.Equal("FFFF", fill.ComboBoxEnd.Text)
             fill.ComboBoxStart.Text = ""
             Assert.Equal("0", fill.ComboBoxStart.Text)
+            fill.ComboBoxStart.Text = "xyz"
+            Assert.Equal("0", fill.ComboBoxStart.Text)
+            fill.ComboBoxStart.Text = "100"
+            fill.ComboBoxEnd.Text = "20"
+            fill.ButtonOk.PerformClick()
+            Assert.Equal(256L, fill.FillEnd)
         End Using
     End Sub
 
@@ -95,7 +101,16 @@ Public Class FindTests
         Using find = Search("Az", False)
             Assert.Equal(New Byte() {65, 122}, find.Find)
         End Using
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("zh-CN")
+        Using find = Search("中A", False)
+            Assert.Equal(New Byte() {&HD6, &HD0, 65}, find.Find)
+        End Using
+        Threading.Thread.CurrentThread.CurrentCulture = culture
         Using find = Search("", True)
+            Assert.False(find.Ok)
+        End Using
+        Using find = Search("hello", True)
             Assert.False(find.Ok)
         End Using
     End Sub
@@ -158,6 +173,13 @@ Public Class GotoTests
             jump.TextBoxGoto.Text = ""
             jump.ButtonCancel.PerformClick()
             Assert.False(jump.Ok)
+            Assert.Equal(0L, jump.Address)
+        End Using
+        Using jump = NewGoto(ModuleEdit.OffsetMode.hex)
+            jump.TextBoxGoto.Text = "1F"
+            jump.RadioButtonOct.Checked = True
+            jump.TextBoxGoto.Text = "1F7"
+            jump.ButtonOk.PerformClick()
             Assert.Equal(0L, jump.Address)
         End Using
     End Sub

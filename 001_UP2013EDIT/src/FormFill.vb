@@ -89,6 +89,7 @@ Friend Class FormFill
         End If
         mFillStart = CLng("&h" & ComboBoxStart.Text)
         mFillEnd = CLng("&h" & ComboBoxEnd.Text)
+        If mFillEnd < mFillStart Then mFillEnd = mFillStart
         ' Hide instead of Close leaves the values readable by the caller.
         Me.Hide()
     End Sub
@@ -107,8 +108,9 @@ Friend Class FormFill
     'ComboBoxStart_TextChanged
     Private Sub ComboBoxStart_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxStart.TextChanged
         If mBusy Then Exit Sub 'once only
-        If ComboBoxStart.Text = "" Then
-            ' An empty box becomes 0 so the hex conversions below always have a digit to parse.
+        If ComboBoxStart.Text = "" OrElse ComboBoxStart.Text Like "*[!0-9A-Fa-f]*" Then
+            ' An empty box, or pasted text that is not hex, becomes 0 so the hex conversions below
+            ' always have digits to parse.
             ComboBoxStart.Text = 0
             ComboBoxStart.SelectAll()
         End If
@@ -121,13 +123,13 @@ Friend Class FormFill
     'ComboBoxEnd TextChanged
     Private Sub ComboBoxEnd_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxEnd.TextChanged
         If mBusy Then Exit Sub 'once only
-        If ComboBoxEnd.Text = "" Then
+        If ComboBoxEnd.Text = "" OrElse ComboBoxEnd.Text Like "*[!0-9A-Fa-f]*" Then
             ComboBoxEnd.Text = 0
             ComboBoxEnd.SelectAll()
         End If
         If ComboBoxEnd.Text = "00" Then ComboBoxEnd.Text = "0"
         ' End is only pulled up to Start when it has more digits, so a short entry still being
-        ' typed, such as "1" on the way to "100" with Start "20", is left alone.
+        ' typed, such as "1" on the way to "100" with Start "20", is left alone; Ok pulls it up.
         If ComboBoxEnd.Text.Length > ComboBoxStart.Text.Length AndAlso CLng("&h" & ComboBoxEnd.Text) < CLng("&h" & ComboBoxStart.Text) Then ComboBoxEnd.Text = ComboBoxStart.Text
         If CLng("&h" & ComboBoxEnd.Text) > mMaxAdds Then ComboBoxEnd.Text = Hex(mMaxAdds)
     End Sub

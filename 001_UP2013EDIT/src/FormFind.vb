@@ -66,6 +66,8 @@ Friend Class FormFind
 
         sSrch = TextBoxSearch.Text
         FindDown = CheckBoxDown.Checked
+        ' Text that is not hex, typed in text mode or pasted, counts as empty in hex mode.
+        If RadioButtonHex.Checked AndAlso sSrch Like "*[!0-9A-Fa-f]*" Then sSrch = ""
         ' On empty input Ok becomes False and Find keeps whatever bytes an earlier search left.
         If sSrch <> "" Then
             iLen = sSrch.Length
@@ -83,10 +85,9 @@ Friend Class FormFind
                     mFind(i \ 2) = CByte("&h" & Mid(sSrch, i, 2))
                 Next
             Else
-                ReDim mFind(iLen - 1)
-                For i = 1 To iLen
-                    mFind(i - 1) = CByte(Asc(Mid(sSrch, i, 1)))
-                Next
+                ' Each character gives its bytes in the culture's ANSI code page, two for a
+                ' double-byte character such as Chinese text.
+                mFind = System.Text.Encoding.GetEncoding(System.Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetBytes(sSrch)
             End If
             mOk = True
         Else

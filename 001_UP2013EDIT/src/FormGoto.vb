@@ -166,16 +166,22 @@ Friend Class FormGoto
         If ( st = "" ) Then
             Return 0
         End If
-        Select Case mOffsetMode
-            Case ModuleEdit.OffsetMode.dec
-                res = st
-            Case ModuleEdit.OffsetMode.hex
-                ' The VB literal prefix makes the string conversion parse the base, for example
-                ' "1F" becomes "&h1F", which is 31.
-                res = "&h" & st
-            Case ModuleEdit.OffsetMode.oct
-                res = "&o" & st
-        End Select
+        Try
+            Select Case mOffsetMode
+                Case ModuleEdit.OffsetMode.dec
+                    res = st
+                Case ModuleEdit.OffsetMode.hex
+                    ' The VB literal prefix makes the string conversion parse the base, for example
+                    ' "1F" becomes "&h1F", which is 31.
+                    res = "&h" & st
+                Case ModuleEdit.OffsetMode.oct
+                    res = "&o" & st
+            End Select
+        Catch ex As InvalidCastException
+            ' Text that does not read in the current base, such as "1F" kept after switching from
+            ' hex to dec, counts as 0 too.
+            Return 0
+        End Try
         Return res
     End Function
 

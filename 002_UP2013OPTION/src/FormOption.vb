@@ -381,7 +381,7 @@ Public Class FormOption
         '********************************************************************************************************
 
         '***************************************编程脉冲超时*****************************************************
-        If mDev.SizeAllNor > 0 Then
+        If dev.SizeAllNor > 0 Then
             If optnew.PulseNor <> optold.PulseNor Then
                 GetOptInfo += Lang("   编程脉冲NOR: ", "   Program Pulse NOR: ") & optnew.PulseNor.ToString() & "nS" & vbCrLf
             End If
@@ -392,7 +392,7 @@ Public Class FormOption
                 GetOptInfo += Lang("   擦除超时NOR: ", "   Erase Timeout NOR: ") & optnew.TimeEraseNorOnce.ToString() & "S" & vbCrLf
             End If
         End If
-        If mDev.SizeAllNand > 0 Then
+        If dev.SizeAllNand > 0 Then
             If optnew.PulseNand <> optold.PulseNand Then
                 GetOptInfo += Lang("   编程脉冲NAND: ", "   Program Pulse NAND: ") & optnew.PulseNand.ToString() & "nS" & vbCrLf
             End If
@@ -403,7 +403,7 @@ Public Class FormOption
                 GetOptInfo += Lang("   擦除超时NAND: ", "   Erase Timeout NAND: ") & optnew.TimeEraseNand.ToString() & "S" & vbCrLf
             End If
         End If
-        If mDev.SizeAllSram > 0 Then
+        If dev.SizeAllSram > 0 Then
             If optnew.PulseSram <> optold.PulseSram Then
                 GetOptInfo += Lang("   SRAM访问脉冲: ", "   Acess Pulse: ") & optnew.PulseSram.ToString() & "nS" & vbCrLf
             End If
@@ -428,10 +428,10 @@ Public Class FormOption
         End If
         If optnew.NoneChecksumBigBuffer <> optold.NoneChecksumBigBuffer Then
             GetOptInfo += Lang("   超过下面容量的文件不计算校验码: ", "   Larger than the following size do not calculate  checksum:")
-            If mOpt.NoneChecksumBigBuffer = 0 Then
+            If optnew.NoneChecksumBigBuffer = 0 Then
                 GetOptInfo += Lang("没有选择", "None") + vbCrLf
             Else
-                GetOptInfo += (Opt.NoneChecksumBigBuffer \ 1073741824).ToString() + "GB" + vbCrLf
+                GetOptInfo += (optnew.NoneChecksumBigBuffer \ 1073741824).ToString() + "GB" + vbCrLf
             End If
         End If
         '********************************************************************************************************
@@ -493,7 +493,7 @@ Public Class FormOption
         GetOptInfo += Lang("   更改缓冲区路径: ", "   Changing the buffer path: ") & opt.BufferPath.ToString() & vbCrLf
         GetOptInfo += Lang("   选择校验码: ", "   Select checksum type: ") & opt.ChecksumAlgo.ToString() & vbCrLf
         GetOptInfo += Lang("   超过下面容量的文件不计算校验码: ", "   Larger than the following size do not calculate  checksum:")
-        If mOpt.NoneChecksumBigBuffer = 0 Then
+        If opt.NoneChecksumBigBuffer = 0 Then
             GetOptInfo += Lang("没有选择", "None") + vbCrLf
         Else
             GetOptInfo += (opt.NoneChecksumBigBuffer \ 1073741824).ToString() + "GB" + vbCrLf
