@@ -660,11 +660,11 @@ Public Class FormOption
     '量产日志路径
     Private Sub ButtonLogPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLogPath.Click
         '保存日志路径
-        Dim bForder As New FolderBrowserDialog()
-        bForder.ShowDialog()
+        Dim bFolder As New FolderBrowserDialog()
+        bFolder.ShowDialog()
         ' A fresh dialog starts with an empty SelectedPath, so cancelling leaves the current log
         ' path unchanged.
-        If bForder.SelectedPath <> "" Then TextBoxLogPath.Text = bForder.SelectedPath
+        If bFolder.SelectedPath <> "" Then TextBoxLogPath.Text = bFolder.SelectedPath
     End Sub
 
     '设置缓冲区路径
