@@ -98,7 +98,7 @@ Friend Class FormFill
     Private Sub ComboBoxFill_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBoxEnd.KeyPress, ComboBoxStart.KeyPress, ComboBoxFill.KeyPress
         If InStr("01234567890ABCDEFabcdef", e.KeyChar) > 0 Then
             e.KeyChar = UCase(e.KeyChar) 'uppercase and hex-numeric
-        ElseIf Asc(e.KeyChar) = 8 Then 'allow backspace
+        ElseIf e.KeyChar = vbBack Then 'allow backspace
         Else
             ' ChrW(0) drops the keystroke, so typed text is only hex digits or backspace.
             e.KeyChar = ChrW(0) 'else mask char

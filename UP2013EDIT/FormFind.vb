@@ -43,12 +43,12 @@ Friend Class FormFind
             DoOk()
         End If
         If RadioButtonHex.Checked Then
-            ' In hex mode only hex digits and backspace (8) get through, and letters are
+            ' In hex mode only hex digits and backspace get through, and letters are
             ' uppercased.
             If InStr("01234567890ABCDEFabcdef", e.KeyChar) > 0 Then
                 e.KeyChar = UCase(e.KeyChar)
             Else
-                If Asc(e.KeyChar) <> 8 Then
+                If e.KeyChar <> vbBack Then
                     e.KeyChar = vbNullChar
                 End If
             End If

@@ -101,23 +101,23 @@ Friend Class FormGoto
             Case ModuleEdit.OffsetMode.hex
 
                 ' Lowercase hex is uppercased to match Hex() output. A KeyChar of vbNullChar drops
-                ' the key, and backspace (8) passes through.
+                ' the key, and backspace passes through.
                 If ( InStr( "01234567890ABCDEFabcdef", e.KeyChar, CompareMethod.Binary) > 0 ) Then
                     e.KeyChar = UCase(e.KeyChar)
-                ElseIf ( Asc(e.KeyChar) <> 8 ) Then
+                ElseIf ( e.KeyChar <> vbBack ) Then
                     e.KeyChar = vbNullChar
                 End If
 
             Case ModuleEdit.OffsetMode.dec
                 If ( InStr( "01234567890", e.KeyChar, CompareMethod.Binary) > 0 ) Then
                     e.KeyChar = UCase(e.KeyChar)
-                ElseIf ( Asc(e.KeyChar) <> 8 ) Then
+                ElseIf ( e.KeyChar <> vbBack ) Then
                     e.KeyChar = vbNullChar
                 End If
             Case ModuleEdit.OffsetMode.oct
                 If ( InStr( "01234567", e.KeyChar, CompareMethod.Binary) > 0 ) Then
                     e.KeyChar = UCase(e.KeyChar)
-                ElseIf ( Asc(e.KeyChar) <> 8 ) Then
+                ElseIf ( e.KeyChar <> vbBack ) Then
                     e.KeyChar = vbNullChar
                 End If
 
