@@ -3,7 +3,6 @@ Friend Class FormFind
     Private mFind() As Byte
     Private mLanguage As String
     Property FindDown As Boolean
-    Private mBusy As Boolean
 
     ReadOnly Property Ok() As Boolean
         Get
