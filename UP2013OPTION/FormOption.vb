@@ -270,7 +270,7 @@ Public Class FormOption
 
         Me.nudMaxSuccess.Value = mSta.MaxSuccess
         Me.nudMaxFalure.Value = mSta.MaxFalure
-        ' The shown code never assigns mStatsNow, so it stays 0 and the first host's counters are
+        ' Nothing here assigns mStatsNow, so it stays 0 and the first host's counters are
         ' displayed. This matches the "Site #1" caption.
         Me.TextBoxSuccess.Text = mSta.Success(mStatsNow).ToString
         Me.TextBoxFalure.Text = mSta.Falure(mStatsNow).ToString
@@ -461,7 +461,6 @@ Public Class FormOption
     Public Function GetOptInfo(ByVal opt As gOptionStructure, ByVal sta As gStatsStructure, ByVal dev As gDeviceStructure) As String
         ' This builds a summary of every setting regardless of changes. Voltages are printed in
         ' volts with two decimals, e.g. 3300 gives "3.30V".
-        GetOptInfo = ""
 
         '显示编程电压
         GetOptInfo = Lang("   编程电压: ", "   Program Voltage: ")
